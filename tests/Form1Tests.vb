@@ -35,9 +35,13 @@ Public Class Form1Tests
         File.WriteAllText(Path.Combine(folder, name & ".dat"), value & vbCrLf)
     End Sub
 
-    Private Sub OpenAndStart()
+    Private Sub Open()
         form = New kazuateSP.Form1()
         form.Show()
+    End Sub
+
+    Private Sub OpenAndStart()
+        Open()
         form.IOO.Checked = True
         form.Button2.PerformClick()
     End Sub
@@ -67,8 +71,7 @@ Public Class Form1Tests
     Public Sub OpenLoadsRecordsAndWaitsForStart()
         Record("hyaku", "100") : Record("sen", "1000") : Record("itiman", "10000")
         Record("juuman", "100000") : Record("hyakuman", "1000000")
-        form = New kazuateSP.Form1()
-        form.Show()
+        Open()
         Assert.Equal({"100", "1000", "10000", "100000", "1000000", "0"},
                      {form.l_hyaku.Text, form.l_sen.Text, form.l_itiman.Text, form.l_juuman.Text, form.l_hyakuman.Text, form.l_issenman.Text})
         Assert.False(form.TextBox1.Enabled Or form.Button1.Enabled Or form.Button3.Enabled)
@@ -76,8 +79,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartUnlocksGuessingAndLocksTheRange()
-        form = New kazuateSP.Form1()
-        form.Show()
+        Open()
         form.ListBox1.Items.Add("an earlier game")
         form.IOOOOOOO.Checked = True
         form.Button2.PerformClick()
