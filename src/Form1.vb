@@ -149,34 +149,34 @@ Public Class Form1
             Label7.Text = CStr(x)
             MsgBox("おめでとうございます！大正解です。記録は、 " & CStr(chance) & " 回です。")
             ' The record is replaced only when strictly fewer guesses were used. A tie keeps the
-            ' old record.
+            ' old record. A record of 0 means none is stored yet, so any win replaces it.
             If max = 100 Then
-                If chance < hyaku Then
+                If chance < hyaku Or hyaku = 0 Then
                     m100()
                 End If
             End If
             If max = 1000 Then
-                If chance < sen Then
+                If chance < sen Or sen = 0 Then
                     m1000()
                 End If
             End If
             If max = 10000 Then
-                If chance < itiman Then
+                If chance < itiman Or itiman = 0 Then
                     m10000()
                 End If
             End If
             If max = 100000 Then
-                If chance < juuman Then
+                If chance < juuman Or juuman = 0 Then
                     m100000()
                 End If
             End If
             If max = 1000000 Then
-                If chance < hyakuman Then
+                If chance < hyakuman Or hyakuman = 0 Then
                     m1000000()
                 End If
             End If
             If max = 10000000 Then
-                If chance < issenman Then
+                If chance < issenman Or issenman = 0 Then
                     m10000000()
                 End If
             End If

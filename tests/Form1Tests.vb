@@ -102,9 +102,12 @@ Public Class Form1Tests
         Assert.DoesNotContain("You got a high score.", captions)
     End Sub
 
-    <Fact>
-    Public Sub FewerGuessesWriteANewHighScore()
-        Record("hyaku", "100")
+    ' Nothing stands for a range with no record file yet: its record loads as 0.
+    <Theory>
+    <InlineData("100")>
+    <InlineData(Nothing)>
+    Public Sub FewerGuessesWriteANewHighScore(stored As String)
+        If stored IsNot Nothing Then Record("hyaku", stored)
         OpenAndStart()
         Dim guesses = WinByHalving()
         Assert.Contains("You got a high score.", captions)
