@@ -128,10 +128,11 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ans = 0
+        ' Text that is not a number is ignored, and the turn is not counted.
+        If Not IsNumeric(TextBox1.Text) Then Exit Sub
         ' Every submitted guess counts, including the correct one. A first-try win records 1.
         chance = chance + 1
-        ' The text is converted implicitly to Integer, so it must hold a whole number. Otherwise
-        ' the conversion throws after chance has already been counted.
+        ' The text is converted implicitly to Integer.
         ans = TextBox1.Text
         TextBox1.Text = ""
         If ans > x Then

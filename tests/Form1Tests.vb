@@ -127,12 +127,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AGuessThatIsNotAWholeNumberThrowsAfterTheTurnIsCounted()
+    Public Sub AGuessThatIsNotANumberIsIgnoredAndNotCounted()
         OpenAndStart()
-        form.TextBox1.Text = "fifty"
-        Assert.Throws(Of InvalidCastException)(Sub() form.Button1.PerformClick())
+        For Each entry In {"fifty", ""}
+            form.TextBox1.Text = entry
+            form.Button1.PerformClick()
+        Next
+        Assert.Empty(form.ListBox1.Items)
         form.TextBox1.Text = "0"
         form.Button1.PerformClick()
-        Assert.Equal("2 -> 0・・・もっと大きい。", CStr(form.ListBox1.Items(0)))
+        Assert.Equal("1 -> 0・・・もっと大きい。", CStr(form.ListBox1.Items(0)))
     End Sub
 End Class
