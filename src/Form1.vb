@@ -208,7 +208,7 @@ Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Giving up adds a turn to the list but never reaches the record check.
         chance = chance + 1
-        ListBox1.Items.Add(CStr(chance) & " -> " & "ギヴアップ")
+        ListBox1.Items.Insert(0, CStr(chance) & " -> " & "ギヴアップ")
         Button1.Enabled = False
         TextBox1.Enabled = False
         TextBox1.BackColor = Color.Gray
