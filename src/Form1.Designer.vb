@@ -12,13 +12,13 @@ Partial Class Form1
         MyBase.Dispose(disposing)
     End Sub
 
-    'Windows フォーム デバイナが必要です
+    'Windows フォーム デザイナが必要です
     Private components As System.ComponentModel.IContainer
 
-    'メモ: 以下の手順は Windows フォーム デバイナで必要です
-    '変更するには、Windows フォーム デバイナを使用してください。
-    '後は、コード エディタを使用しないでください。コード エディタで行った変更は、デバイナで
-    '修正でいないかもしれません。
+    'メモ: 以下の手順は Windows フォーム デザイナで必要です
+    '変更するには、Windows フォーム デザイナを使用してください。
+    '後は、コード エディタを使用しないでください。コード エディタで行った変更は、デザイナで
+    '修正できないかもしれません。
 
     Friend WithEvents IOOOOOO As System.Windows.Forms.RadioButton
     Friend WithEvents Label11 As System.Windows.Forms.Label
@@ -57,8 +57,8 @@ Partial Class Form1
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 
-    'メモ: 以下のプロシージャは、Windows フォーム デバイナで必要です。
-    'Windows フォーム デバイナは、このプロシージャを使用して変更できます。
+    'メモ: 以下のプロシージャは、Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナは、このプロシージャを使用して変更できます。
     'コードエディタを使って変更しないでください。
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container

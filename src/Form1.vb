@@ -1,12 +1,12 @@
 Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows フォーム デバイナによって生成されたコード "
+#Region " Windows フォーム デザイナによって生成されたコード "
 
     Public Sub New()
         MyBase.New()
 
-        'この呼び出しは、Windows フォーム デバイナで必要です。
+        'この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
 
         'InitializeComponent() 呼び出しの後で初期化処理を追加します
